@@ -1,0 +1,1 @@
+<%@ Application Codebehind="Global.asax.vb" Inherits="CustomerServiceLog.Global_asax" Language="VB" %>
