@@ -6,6 +6,48 @@ Partial Public Class sqlserver_local
     
     Partial Public Class tblGSUserSetupDataTable
         Inherits Global.System.Data.TypedTableBase(Of tblGSUserSetupRow)
+        Private columnUser As Global.System.Data.DataColumn
+        Private columnName As Global.System.Data.DataColumn
+        Private columnEmail As Global.System.Data.DataColumn
+        Private columnCompID As Global.System.Data.DataColumn
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblGSUserSetup"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then Me.CaseSensitive = table.CaseSensitive
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then Me.Locale = table.Locale
+            If (table.Namespace <> table.DataSet.Namespace) Then Me.Namespace = table.Namespace
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        Friend Sub InitVars()
+            Me.columnUser = MyBase.Columns("User")
+            Me.columnName = MyBase.Columns("Name")
+            Me.columnEmail = MyBase.Columns("Email")
+            Me.columnCompID = MyBase.Columns("CompID")
+        End Sub
+        Private Sub InitClass()
+            Me.columnUser = New Global.System.Data.DataColumn("User", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUser)
+            Me.columnName = New Global.System.Data.DataColumn("Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnName)
+            Me.columnEmail = New Global.System.Data.DataColumn("Email", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmail)
+            Me.columnCompID = New Global.System.Data.DataColumn("CompID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompID)
+        End Sub
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblGSUserSetupRow(builder)
+        End Function
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblGSUserSetupRow)
+        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

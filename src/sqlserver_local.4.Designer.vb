@@ -244,6 +244,22 @@ Partial Public Class sqlserver_local
             xs.Add(dsSchema)
             Return type
         End Function
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblSrvIssueCategory"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then Me.CaseSensitive = table.CaseSensitive
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then Me.Locale = table.Locale
+            If (table.Namespace <> table.DataSet.Namespace) Then Me.Namespace = table.Namespace
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
     End Class
     
     '''<summary>
@@ -325,6 +341,19 @@ Partial Public Class sqlserver_local
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event tblZENBEVIATaskCategoryRowDeleting As tblZENBEVIATaskCategoryRowChangeEventHandler
         
+        Friend Sub InitVars()
+            Me.columncategory = MyBase.Columns("category")
+        End Sub
+        Private Sub InitClass()
+            Me.columncategory = New Global.System.Data.DataColumn("category", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncategory)
+        End Sub
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblZENBEVIATaskCategoryRow(builder)
+        End Function
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblZENBEVIATaskCategoryRow)
+        End Function
     End Class
     
 End Class

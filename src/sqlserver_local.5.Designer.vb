@@ -261,6 +261,26 @@ Partial Public Class sqlserver_local
             xs.Add(dsSchema)
             Return type
         End Function
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblSrvCallLog"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then Me.CaseSensitive = table.CaseSensitive
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then Me.Locale = table.Locale
+            If (table.Namespace <> table.DataSet.Namespace) Then Me.Namespace = table.Namespace
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        Public Event tblSrvCallLogRowChanging As tblSrvCallLogRowChangeEventHandler
+        Public Event tblSrvCallLogRowChanged As tblSrvCallLogRowChangeEventHandler
+        Public Event tblSrvCallLogRowDeleting As tblSrvCallLogRowChangeEventHandler
+        Public Event tblSrvCallLogRowDeleted As tblSrvCallLogRowChangeEventHandler
     End Class
     
     '''<summary>
@@ -527,7 +547,7 @@ Partial Public Class sqlserver_local
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddtblSrvCallLog1Row(ByVal row As tblSrvCallLog1Row)
+        Public Overloads Sub AddtblSrvCallLog1Row(ByVal row As tblSrvCallLog1Row)
             Me.Rows.Add(row)
         End Sub
         

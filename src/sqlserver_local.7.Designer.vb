@@ -249,6 +249,57 @@ Partial Public Class sqlserver_local
             xs.Add(dsSchema)
             Return type
         End Function
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "TblZenbeviaTaskRequest"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then Me.CaseSensitive = table.CaseSensitive
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then Me.Locale = table.Locale
+            If (table.Namespace <> table.DataSet.Namespace) Then Me.Namespace = table.Namespace
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        Friend Sub InitVars()
+            Me.columnSystemId = MyBase.Columns("SystemId")
+            Me.columnCompId = MyBase.Columns("CompId")
+            Me.columnRequestedByID = MyBase.Columns("RequestedByID")
+            Me.columnRequestedBy = MyBase.Columns("RequestedBy")
+            Me.columnTaskId = MyBase.Columns("TaskId")
+            Me.columnTitle = MyBase.Columns("Title")
+            Me.columnDateRequested = MyBase.Columns("DateRequested")
+            Me.columnDescription = MyBase.Columns("Description")
+            Me.columnSr = MyBase.Columns("Sr")
+            Me.columnStatus = MyBase.Columns("Status")
+            Me.columnManagerID = MyBase.Columns("ManagerID")
+            Me.columnManager = MyBase.Columns("Manager")
+            Me.columnPriority = MyBase.Columns("Priority")
+            Me.columnDueDate = MyBase.Columns("DueDate")
+            Me.columnDateCompleted = MyBase.Columns("DateCompleted")
+            Me.columnBilled = MyBase.Columns("Billed")
+            Me.columnCreatedUserID = MyBase.Columns("CreatedUserID")
+            Me.columnCreatedDate = MyBase.Columns("CreatedDate")
+            Me.columnModifiedUserID = MyBase.Columns("ModifiedUserID")
+            Me.columnModifiedDate = MyBase.Columns("ModifiedDate")
+            Me.columnAssignedTo = MyBase.Columns("AssignedTo")
+            Me.columnAssignedToID = MyBase.Columns("AssignedToID")
+            Me.columnGroupID = MyBase.Columns("GroupID")
+            Me.columnEstimatedDateCompletion = MyBase.Columns("EstimatedDateCompletion")
+        End Sub
+        Public ReadOnly Property TaskIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTaskId
+            End Get
+        End Property
+        Public Event TblZenbeviaTaskRequestRowChanging As TblZenbeviaTaskRequestRowChangeEventHandler
+        Public Event TblZenbeviaTaskRequestRowChanged As TblZenbeviaTaskRequestRowChangeEventHandler
+        Public Event TblZenbeviaTaskRequestRowDeleting As TblZenbeviaTaskRequestRowChangeEventHandler
+        Public Event TblZenbeviaTaskRequestRowDeleted As TblZenbeviaTaskRequestRowChangeEventHandler
     End Class
     
     '''<summary>
@@ -505,7 +556,7 @@ Partial Public Class sqlserver_local
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddTblZenbeviaTaskRow(ByVal row As TblZenbeviaTaskRow)
+        Public Overloads Sub AddTblZenbeviaTaskRow(ByVal row As TblZenbeviaTaskRow)
             Me.Rows.Add(row)
         End Sub
         

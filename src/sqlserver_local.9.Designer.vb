@@ -6,6 +6,9 @@ Partial Public Class sqlserver_local
     
     Partial Public Class TblZenbeviaTaskRequestRow
         Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

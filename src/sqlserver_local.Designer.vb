@@ -571,4 +571,230 @@ Partial Public Class sqlserver_local
         Me.relationFK_TblZenbeviaTaskDetail_TblZenbeviaTask = Me.Relations("FK_TblZenbeviaTaskDetail_TblZenbeviaTask")
     End Sub
     
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "sqlserver_local"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/sqlserver_local.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tabletblGSUserSetup = New tblGSUserSetupDataTable()
+        MyBase.Tables.Add(Me.tabletblGSUserSetup)
+        Me.tabletblGsUserPermissions = New tblGsUserPermissionsDataTable()
+        MyBase.Tables.Add(Me.tabletblGsUserPermissions)
+        Me.tabletblGSCompInfo = New tblGSCompInfoDataTable()
+        MyBase.Tables.Add(Me.tabletblGSCompInfo)
+        Me.tabletblGSUserSetup1 = New tblGSUserSetup1DataTable()
+        MyBase.Tables.Add(Me.tabletblGSUserSetup1)
+        Me.tabletblGSUserSetup2 = New tblGSUserSetup2DataTable()
+        MyBase.Tables.Add(Me.tabletblGSUserSetup2)
+        Me.tableDataTable1 = New DataTable1DataTable()
+        MyBase.Tables.Add(Me.tableDataTable1)
+        Me.tabletblGSUserSetup3 = New tblGSUserSetup3DataTable()
+        MyBase.Tables.Add(Me.tabletblGSUserSetup3)
+        Me.tabletblPaDepartment = New tblPaDepartmentDataTable()
+        MyBase.Tables.Add(Me.tabletblPaDepartment)
+        Me.tabletblSrvIssueCategory = New tblSrvIssueCategoryDataTable()
+        MyBase.Tables.Add(Me.tabletblSrvIssueCategory)
+        Me.tabletblZENBEVIATaskCategory = New tblZENBEVIATaskCategoryDataTable()
+        MyBase.Tables.Add(Me.tabletblZENBEVIATaskCategory)
+        Me.tabletblSrvCallLog = New tblSrvCallLogDataTable()
+        MyBase.Tables.Add(Me.tabletblSrvCallLog)
+        Me.tabletblSrvCallLog1 = New tblSrvCallLog1DataTable()
+        MyBase.Tables.Add(Me.tabletblSrvCallLog1)
+        Me.tabletblSrvAssistants = New tblSrvAssistantsDataTable()
+        MyBase.Tables.Add(Me.tabletblSrvAssistants)
+        Me.tableTblZenbeviaTaskRequest = New TblZenbeviaTaskRequestDataTable()
+        MyBase.Tables.Add(Me.tableTblZenbeviaTaskRequest)
+        Me.tableTblZenbeviaTask = New TblZenbeviaTaskDataTable()
+        MyBase.Tables.Add(Me.tableTblZenbeviaTask)
+        Me.tableTblZenbeviaTaskDetail = New TblZenbeviaTaskDetailDataTable()
+        MyBase.Tables.Add(Me.tableTblZenbeviaTaskDetail)
+        Me.tabletblGSUserSetup4 = New tblGSUserSetup4DataTable()
+        MyBase.Tables.Add(Me.tabletblGSUserSetup4)
+        Me.relationFK_TblZenbeviaTask_TblZenbeviaTaskRequest = New Global.System.Data.DataRelation("FK_TblZenbeviaTask_TblZenbeviaTaskRequest", New Global.System.Data.DataColumn() {Me.tableTblZenbeviaTaskRequest.TaskIdColumn}, New Global.System.Data.DataColumn() {Me.tableTblZenbeviaTask.TaskRequestIdColumn}, false)
+        Me.Relations.Add(Me.relationFK_TblZenbeviaTask_TblZenbeviaTaskRequest)
+        Me.relationFK_TblZenbeviaTaskDetail_TblZenbeviaTask = New Global.System.Data.DataRelation("FK_TblZenbeviaTaskDetail_TblZenbeviaTask", New Global.System.Data.DataColumn() {Me.tableTblZenbeviaTask.TaskIdColumn}, New Global.System.Data.DataColumn() {Me.tableTblZenbeviaTaskDetail.TaskIdColumn}, false)
+        Me.Relations.Add(Me.relationFK_TblZenbeviaTaskDetail_TblZenbeviaTask)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    ' Row classes, row event arguments and row event handlers of the tables.
+    Public Class tblGSUserSetupRow
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Class tblGsUserPermissionsRow
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Class tblGSCompInfoRow
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Class tblGSUserSetup1Row
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Class tblGSUserSetup2Row
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Class DataTable1Row
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Class tblGSUserSetup3Row
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Class tblPaDepartmentRow
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Class tblSrvIssueCategoryRow
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Class tblZENBEVIATaskCategoryRow
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Class tblSrvCallLogRow
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Class tblSrvCallLog1Row
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Class tblSrvAssistantsRow
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Class tblGSUserSetup4Row
+        Inherits Global.System.Data.DataRow
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    Public Delegate Sub tblGsUserPermissionsRowChangeEventHandler(ByVal sender As Object, ByVal e As tblGsUserPermissionsRowChangeEvent)
+    Public Class tblGsUserPermissionsRowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+        Public Sub New(ByVal row As tblGsUserPermissionsRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+    Public Delegate Sub tblGSCompInfoRowChangeEventHandler(ByVal sender As Object, ByVal e As tblGSCompInfoRowChangeEvent)
+    Public Class tblGSCompInfoRowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+        Public Sub New(ByVal row As tblGSCompInfoRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+    Public Delegate Sub tblGSUserSetup1RowChangeEventHandler(ByVal sender As Object, ByVal e As tblGSUserSetup1RowChangeEvent)
+    Public Class tblGSUserSetup1RowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+        Public Sub New(ByVal row As tblGSUserSetup1Row, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+    Public Delegate Sub tblSrvIssueCategoryRowChangeEventHandler(ByVal sender As Object, ByVal e As tblSrvIssueCategoryRowChangeEvent)
+    Public Class tblSrvIssueCategoryRowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+        Public Sub New(ByVal row As tblSrvIssueCategoryRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+    Public Delegate Sub tblZENBEVIATaskCategoryRowChangeEventHandler(ByVal sender As Object, ByVal e As tblZENBEVIATaskCategoryRowChangeEvent)
+    Public Class tblZENBEVIATaskCategoryRowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+        Public Sub New(ByVal row As tblZENBEVIATaskCategoryRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+    Public Delegate Sub tblSrvCallLogRowChangeEventHandler(ByVal sender As Object, ByVal e As tblSrvCallLogRowChangeEvent)
+    Public Class tblSrvCallLogRowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+        Public Sub New(ByVal row As tblSrvCallLogRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+    Public Delegate Sub tblSrvCallLog1RowChangeEventHandler(ByVal sender As Object, ByVal e As tblSrvCallLog1RowChangeEvent)
+    Public Class tblSrvCallLog1RowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+        Public Sub New(ByVal row As tblSrvCallLog1Row, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+    Public Delegate Sub tblSrvAssistantsRowChangeEventHandler(ByVal sender As Object, ByVal e As tblSrvAssistantsRowChangeEvent)
+    Public Class tblSrvAssistantsRowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+        Public Sub New(ByVal row As tblSrvAssistantsRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+    Public Delegate Sub TblZenbeviaTaskRequestRowChangeEventHandler(ByVal sender As Object, ByVal e As TblZenbeviaTaskRequestRowChangeEvent)
+    Public Class TblZenbeviaTaskRequestRowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+        Public Sub New(ByVal row As TblZenbeviaTaskRequestRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+    Public Delegate Sub TblZenbeviaTaskRowChangeEventHandler(ByVal sender As Object, ByVal e As TblZenbeviaTaskRowChangeEvent)
+    Public Class TblZenbeviaTaskRowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+        Public Sub New(ByVal row As TblZenbeviaTaskRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+    Public Delegate Sub TblZenbeviaTaskDetailRowChangeEventHandler(ByVal sender As Object, ByVal e As TblZenbeviaTaskDetailRowChangeEvent)
+    Public Class TblZenbeviaTaskDetailRowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+        Public Sub New(ByVal row As TblZenbeviaTaskDetailRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+    Public Delegate Sub tblGSUserSetup4RowChangeEventHandler(ByVal sender As Object, ByVal e As tblGSUserSetup4RowChangeEvent)
+    Public Class tblGSUserSetup4RowChangeEvent
+        Inherits Global.System.Data.DataRowChangeEventArgs
+        Public Sub New(ByVal row As tblGSUserSetup4Row, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New(row, action)
+        End Sub
+    End Class
+    
 End Class

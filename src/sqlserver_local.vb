@@ -416,6 +416,170 @@ Partial Public Class sqlserver_local
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>
         Public Event tblGSUserSetup4RowDeleting As tblGSUserSetup4RowChangeEventHandler
 
+        Friend Sub InitVars()
+            Me.columnname = MyBase.Columns("name")
+            Me.columnuser = MyBase.Columns("user")
+            Me.columnemail = MyBase.Columns("email")
+        End Sub
+        Private Sub InitClass()
+            Me.columnname = New Global.System.Data.DataColumn("name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnname)
+            Me.columnuser = New Global.System.Data.DataColumn("user", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnuser)
+            Me.columnemail = New Global.System.Data.DataColumn("email", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnemail)
+        End Sub
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblGSUserSetup4Row(builder)
+        End Function
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblGSUserSetup4Row)
+        End Function
+    End Class
+
+    Public Class tblGSUserSetup2DataTable
+        Inherits Global.System.Data.TypedTableBase(Of tblGSUserSetup2Row)
+        Private columnEmail As Global.System.Data.DataColumn
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblGSUserSetup2"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then Me.CaseSensitive = table.CaseSensitive
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then Me.Locale = table.Locale
+            If (table.Namespace <> table.DataSet.Namespace) Then Me.Namespace = table.Namespace
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        Friend Sub InitVars()
+            Me.columnEmail = MyBase.Columns("Email")
+        End Sub
+        Private Sub InitClass()
+            Me.columnEmail = New Global.System.Data.DataColumn("Email", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmail)
+        End Sub
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblGSUserSetup2Row(builder)
+        End Function
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblGSUserSetup2Row)
+        End Function
+    End Class
+    Public Class DataTable1DataTable
+        Inherits Global.System.Data.TypedTableBase(Of DataTable1Row)
+        Private columnEmail As Global.System.Data.DataColumn
+        Private columnName As Global.System.Data.DataColumn
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DataTable1"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then Me.CaseSensitive = table.CaseSensitive
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then Me.Locale = table.Locale
+            If (table.Namespace <> table.DataSet.Namespace) Then Me.Namespace = table.Namespace
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        Friend Sub InitVars()
+            Me.columnEmail = MyBase.Columns("Email")
+            Me.columnName = MyBase.Columns("Name")
+        End Sub
+        Private Sub InitClass()
+            Me.columnEmail = New Global.System.Data.DataColumn("Email", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmail)
+            Me.columnName = New Global.System.Data.DataColumn("Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnName)
+        End Sub
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DataTable1Row(builder)
+        End Function
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DataTable1Row)
+        End Function
+    End Class
+    Public Class tblGSUserSetup3DataTable
+        Inherits Global.System.Data.TypedTableBase(Of tblGSUserSetup3Row)
+        Private columnName As Global.System.Data.DataColumn
+        Private columnEmail As Global.System.Data.DataColumn
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblGSUserSetup3"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then Me.CaseSensitive = table.CaseSensitive
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then Me.Locale = table.Locale
+            If (table.Namespace <> table.DataSet.Namespace) Then Me.Namespace = table.Namespace
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        Friend Sub InitVars()
+            Me.columnName = MyBase.Columns("Name")
+            Me.columnEmail = MyBase.Columns("Email")
+        End Sub
+        Private Sub InitClass()
+            Me.columnName = New Global.System.Data.DataColumn("Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnName)
+            Me.columnEmail = New Global.System.Data.DataColumn("Email", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmail)
+        End Sub
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblGSUserSetup3Row(builder)
+        End Function
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblGSUserSetup3Row)
+        End Function
+    End Class
+    Public Class tblPaDepartmentDataTable
+        Inherits Global.System.Data.TypedTableBase(Of tblPaDepartmentRow)
+        Private columnDepartmentId As Global.System.Data.DataColumn
+        Private columnDescription As Global.System.Data.DataColumn
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tblPaDepartment"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then Me.CaseSensitive = table.CaseSensitive
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then Me.Locale = table.Locale
+            If (table.Namespace <> table.DataSet.Namespace) Then Me.Namespace = table.Namespace
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        Friend Sub InitVars()
+            Me.columnDepartmentId = MyBase.Columns("DepartmentId")
+            Me.columnDescription = MyBase.Columns("Description")
+        End Sub
+        Private Sub InitClass()
+            Me.columnDepartmentId = New Global.System.Data.DataColumn("DepartmentId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDepartmentId)
+            Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescription)
+        End Sub
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblPaDepartmentRow(builder)
+        End Function
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblPaDepartmentRow)
+        End Function
     End Class
 
 End Class
