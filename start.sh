@@ -21,7 +21,7 @@ if [ "${1:-}" = stop ]; then stop; exit 0; fi
 stop
 wait_port() { for _ in $(seq 1 120); do (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null && return 0; sleep 0.5; done; echo "port $1 did not open" >&2; return 1; }
 
-mkdir -p "$RUN/mail" "$RUN/data" "$RUN/nginx"
+mkdir -p "$RUN/mail/new" "$RUN/mail/cur" "$RUN/mail/tmp" "$RUN/data" "$RUN/nginx"
 dotnet build src/CustomerServiceLog.vbproj -nologo -v q
 dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q -o "$RUN/sqlserver"
 

@@ -13,6 +13,7 @@ Public Class Global_asax
         BundleConfig.RegisterBundles(BundleTable.Bundles)
         AuthConfig.RegisterOpenAuth()
         RouteConfig.RegisterRoutes(RouteTable.Routes)
+        System.ComponentModel.TypeDescriptor.AddProvider(New DataRowDescriptionProvider(), GetType(DataRow))
     End Sub
 
     Sub Application_BeginRequest(sender As Object, e As EventArgs)

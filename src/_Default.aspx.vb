@@ -1040,12 +1040,12 @@ Public Class _Default
         ' description of the task equals the reason
         txtDescription.Text = txtReason.Text
 
-        ' InStr is 1-based and returns 0 when "Reason:" is missing. Backing off 3 drops the line
+        ' InStr is 1-based and returns 0 when "Reason:" is missing. Backing off 4 drops the line
         ' break and space written before " Reason:".
         pos = InStr(txtComments.Text, "Reason:")
 
         If pos > 3 Then
-            pos -= 3
+            pos -= 4
         End If
 
         ' With "Reason:" missing, pos is 0 and Mid returns an empty string, so any earlier comment
@@ -1069,7 +1069,7 @@ Public Class _Default
         pos = InStr(txtComments.Text, "Reason:")
 
         If pos > 3 Then
-            pos -= 3
+            pos -= 4
         End If
 
         phrase = Mid(txtComments.Text, 1, pos)

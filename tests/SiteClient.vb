@@ -18,6 +18,7 @@ Public Class SiteClient
     Public Sub New()
         http = New HttpClient(New HttpClientHandler With {.CookieContainer = Cookies, .AllowAutoRedirect = False}) With {
             .BaseAddress = New Uri(BaseUrl), .Timeout = TimeSpan.FromMinutes(5)}
+        http.DefaultRequestHeaders.UserAgent.ParseAdd("Mozilla/5.0 (X11; Linux x86_64) Chrome/120.0")
     End Sub
 
     ''' <summary>A client signed in with a sample user.</summary>
@@ -59,14 +60,15 @@ Public Class SiteClient
 
     ''' <summary>Ticks (or unticks) an item of a check box list by its position.</summary>
     Public Sub Check(id As String, index As Integer, Optional ticked As Boolean = True)
-        Dim key = Name(id) & "$" & index
-        If ticked Then Fields(key) = "on" Else Fields.Remove(key)
+        Dim key = Name(id & "$" & index)
+        Dim box = Regex.Match(Html, "<input[^>]*name=""" & Regex.Escape(key) & """[^>]*>")
+        If ticked Then Fields(key) = If(Attr(box.Value, "value"), "on") Else Fields.Remove(key)
     End Sub
 
     ''' <summary>The posted name of the control whose ID ends the name (ctl00$MainContent$txtReason).</summary>
     Public Function Name(id As String) As String
         If id.StartsWith("__") Then Return id
-        Dim m = Regex.Match(Html, "name=""([^""]*\$" & Regex.Escape(id) & ")""")
+        Dim m = Regex.Match(Html, "(?:name=""|__doPostBack\(&#39;)([^""&]*\$" & Regex.Escape(id) & ")[""&]")
         Return If(m.Success, m.Groups(1).Value, id)
     End Function
 

@@ -4,6 +4,8 @@ Imports Microsoft.Data.Sqlite
 ''' <summary>Reads what the site stored (the stand-in's SQLite files) and mailed (the Maildir).</summary>
 Public Module Stored
     Public ReadOnly RunDir As String = If(Environment.GetEnvironmentVariable("RUN_DIR"), FindRunDir())
+    ' The stand-in creates a database when the site first opens it; the call log page opens both.
+    Private ReadOnly Opened As Boolean = SiteClient.SignedIn().Get("/Default.aspx").IsSuccessStatusCode
 
     Private Function FindRunDir() As String
         Dim d = New DirectoryInfo(AppContext.BaseDirectory)
@@ -14,8 +16,8 @@ Public Module Stored
     End Function
 
     ''' <summary>The first column of the first row, Nothing when there is none.</summary>
-    Public Function Scalar(catalog As String, sql As String, ParamArray args As Object()) As Object
-        Using cn As New SqliteConnection("Data Source=" & Path.Combine(RunDir, "data", catalog & ".db"))
+    Public Function Scalar(catalog As String, sql As String, ParamArray args As Object()) As String
+        Using cn As New SqliteConnection("Mode=ReadOnly;Data Source=" & Path.Combine(RunDir, "data", catalog & ".db"))
             cn.Open()
             Dim cmd = cn.CreateCommand()
             cmd.CommandText = sql
@@ -23,7 +25,7 @@ Public Module Stored
                 cmd.Parameters.AddWithValue("$" & i, args(i))
             Next
             Dim v = cmd.ExecuteScalar()
-            Return If(v Is DBNull.Value, Nothing, v)
+            Return If(v Is DBNull.Value, Nothing, Convert.ToString(v))
         End Using
     End Function
 
