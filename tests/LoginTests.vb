@@ -23,3 +23,22 @@ Public Class LoginTests
         Assert.DoesNotContain(c.Cookies.GetAllCookies(), Function(k) k.Name = ".ASPXAUTH")
     End Sub
 End Class
+
+Public Class MasterPageTests
+    <Fact>
+    Public Sub ApplicationStartRegistersTheStylesheetBundle()
+        Dim c As New SiteClient()
+        c.Get("/Account/Login.aspx")
+        Assert.Contains("<link href=""/Content/Site.css"" rel=""stylesheet""", c.Html)
+        Assert.Equal(HttpStatusCode.OK, c.Get("/Content/Site.css").StatusCode)
+    End Sub
+
+    <Fact>
+    Public Sub PostbackUnderAnotherAntiXsrfTokenIsRefused()
+        Dim c = CallLogPageTests.WithCustomer("ACME")
+        c.Cookies.Add(New Uri(SiteClient.BaseUrl), New Cookie("__AntiXsrfToken", Guid.NewGuid().ToString("N")))
+        c.Change("ddlContact", "wcoyote")
+        Assert.Equal(HttpStatusCode.InternalServerError, c.Response.StatusCode)
+        Assert.Contains("Validation of Anti-XSRF token failed.", c.Html)
+    End Sub
+End Class

@@ -78,8 +78,8 @@ Module Catalogs
         Return list.FindAll(Function(x) x.Trim() <> "")
     End Function
 
-    ' What the project's T-SQL says that SQLite reads otherwise ([names], @params, CAST, LIKE and
-    ' IFNULL-free SQL pass as they are).
+    ' Rewrites what the project's T-SQL says that SQLite reads otherwise; [names], @params, CAST
+    ' and LIKE pass as they are.
     Function Translate(s As String) As String
         s = Regex.Replace(s, "(?<![\w'])N'", "'")
         s = Regex.Replace(s, "\bISNULL\s*\(", "IFNULL(", I)
