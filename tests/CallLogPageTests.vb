@@ -54,6 +54,8 @@ Public Class CallLogPageTests
             Assert.Equal({"Select", "Other", "Pat Boss", "Road Runner", "Wile Coyote"}, c.Options("ddlContact").Select(Function(o) o(1)))
             Assert.Equal("Pat Boss", c.Value("txtManager"))
             Assert.Equal("pat.boss@acme.example", c.Value("txtManagerEmail"))
+            Assert.Equal({"ann.agent@company.example", "", "pat.boss@acme.example", "0", "amy.aide@acme.example"},
+                         Enumerable.Range(0, 5).Select(Function(i) c.BoxValue("chkLstEmails$" & i)))
             Assert.Matches("href=""[^""]*Log.aspx\?CompID=ACME"">\d+/\d+/\d{4} ", c.Html)
         Next
 
@@ -71,6 +73,17 @@ Public Class CallLogPageTests
         c.Change("ddlContact", "1")
         Assert.Equal("", c.Value("txtEmailClient"))
         Assert.True(c.Shows("txtOtherContact"))
+    End Sub
+
+    <Fact>
+    Public Sub EditsOfEmailsAndServiceByUpdateTheirSlots()
+        Dim c = WithCustomer("ACME")
+        c.Change("txtEmailClient", "client@acme.example")
+        c.Change("txtManagerEmail", "boss@acme.example")
+        c.Change("ddlServiceby", "Bob Builder")
+        Assert.Equal("bob.builder@company.example", c.BoxValue("chkLstEmails$0"))
+        Assert.Equal("client@acme.example", c.BoxValue("chkLstEmails$1"))
+        Assert.Equal("boss@acme.example", c.BoxValue("chkLstEmails$2"))
     End Sub
 
     <Fact>

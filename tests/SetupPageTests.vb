@@ -18,12 +18,13 @@ Public Class SetupPageTests
         Assert.True(c.Shows("txtNewCatname") AndAlso c.Shows("txtnewCatDesc") AndAlso c.Shows("btnSave"))
         Assert.True(c.Shows("RequiredFieldValidator15") AndAlso c.Shows("RequiredFieldValidator1"))
 
-        c.Post("btnSave", {"txtNewCatname", "Refund"}, {"txtnewCatDesc", "Refund request"})
+        Dim name = "Refund " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        c.Post("btnSave", {"txtNewCatname", name}, {"txtnewCatDesc", name & " request"})
         Assert.Equal(HttpStatusCode.OK, c.Response.StatusCode)
-        Assert.Contains("<td>Refund request</td>", c.Html)
-        Assert.Equal(1L, CLng(Scalar("BPO", "SELECT COUNT(*) FROM tblSrvIssueCategory WHERE IssueName = 'Refund' AND IssueDescription = 'Refund request'")))
+        Assert.Contains("<td>" & name & " request</td>", c.Html)
+        Assert.Equal(1L, CLng(Scalar("BPO", "SELECT COUNT(*) FROM tblSrvIssueCategory WHERE IssueName = $0 AND IssueDescription = $1", name, name & " request")))
 
         c.Get("/Default.aspx")
-        Assert.Contains(c.Options("ddlIssueCat"), Function(o) o(1) = "Refund request")
+        Assert.Contains(c.Options("ddlIssueCat"), Function(o) o(1) = name & " request")
     End Sub
 End Class

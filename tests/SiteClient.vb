@@ -83,6 +83,11 @@ Public Class SiteClient
         Return If(m.Success, WebUtility.HtmlDecode(Regex.Replace(m.Groups(2).Value, "<[^>]*>", "")).Trim(), Nothing)
     End Function
 
+    ''' <summary>The value a check box (or other input) carries, by its ID (chkLstEmails$2).</summary>
+    Public Function BoxValue(id As String) As String
+        Return Attr(Regex.Match(Html, "<input[^>]*name=""" & Regex.Escape(Name(id)) & """[^>]*>").Value, "value")
+    End Function
+
     Public Function Shows(id As String) As Boolean
         Return Regex.IsMatch(Html, "\bid=""[^""]*_" & Regex.Escape(id) & """")
     End Function
