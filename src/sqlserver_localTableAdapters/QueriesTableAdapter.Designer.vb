@@ -52,7 +52,7 @@ Namespace sqlserver_localTableAdapters
         End Sub
 
         Public Overloads Overridable Function getMaxID() As Global.System.Nullable(Of Long)
-            Dim returnValue As Object = Me.ExecuteScalar(Me.CommandCollection(0))
+            Dim returnValue As Object = ExecuteScalar(Me.CommandCollection(0))
             If (returnValue Is Nothing) Then
                 Return New Global.System.Nullable(Of Long)()
             End If
@@ -61,7 +61,7 @@ Namespace sqlserver_localTableAdapters
 
         Public Overloads Overridable Function getEndTimeByCompID(ByVal CompID As String) As Global.System.Nullable(Of Date)
             Me.CommandCollection(1).Parameters(0).Value = CType(CompID,String)
-            Dim returnValue As Object = Me.ExecuteScalar(Me.CommandCollection(1))
+            Dim returnValue As Object = ExecuteScalar(Me.CommandCollection(1))
             If (returnValue Is Nothing) Then
                 Return New Global.System.Nullable(Of Date)()
             End If
@@ -70,7 +70,7 @@ Namespace sqlserver_localTableAdapters
 
         Public Overloads Overridable Function getDepartmentID(ByVal FirstName As String) As Global.System.Nullable(Of Integer)
             Me.CommandCollection(2).Parameters(0).Value = CType(FirstName,String)
-            Dim returnValue As Object = Me.ExecuteScalar(Me.CommandCollection(2))
+            Dim returnValue As Object = ExecuteScalar(Me.CommandCollection(2))
             If (returnValue Is Nothing) Then
                 Return New Global.System.Nullable(Of Integer)()
             End If
@@ -103,7 +103,7 @@ Namespace sqlserver_localTableAdapters
         End Function
 
         Public Overloads Overridable Function getNextTaskID() As Global.System.Nullable(Of Integer)
-            Dim returnValue As Object = Me.ExecuteScalar(Me.CommandCollection(4))
+            Dim returnValue As Object = ExecuteScalar(Me.CommandCollection(4))
             If (returnValue Is Nothing) Then
                 Return New Global.System.Nullable(Of Integer)()
             End If
@@ -111,14 +111,14 @@ Namespace sqlserver_localTableAdapters
         End Function
 
         Public Overloads Overridable Function qryWebZENBEVIATaskGetNextIdTask() As Global.System.Nullable(Of Integer)
-            Dim returnValue As Object = Me.ExecuteScalar(Me.CommandCollection(5))
+            Dim returnValue As Object = ExecuteScalar(Me.CommandCollection(5))
             If (returnValue Is Nothing) Then
                 Return New Global.System.Nullable(Of Integer)()
             End If
             Return New Global.System.Nullable(Of Integer)(CType(returnValue,Integer))
         End Function
 
-        Private Function ExecuteScalar(ByVal command As Global.System.Data.SqlClient.SqlCommand) As Object
+        Friend Shared Function ExecuteScalar(ByVal command As Global.System.Data.SqlClient.SqlCommand) As Object
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then

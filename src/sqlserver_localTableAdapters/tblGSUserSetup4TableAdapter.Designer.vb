@@ -94,17 +94,17 @@ Namespace sqlserver_localTableAdapters
 
         Public Overloads Overridable Function GetFullName(ByVal User As String) As String
             Me.CommandCollection(1).Parameters(0).Value = CType(User,String)
-            Return CType(Me.ExecuteScalar(Me.CommandCollection(1)),String)
+            Return CType(QueriesTableAdapter.ExecuteScalar(Me.CommandCollection(1)),String)
         End Function
 
         Public Overloads Overridable Function ZENBEVIAEmailFromNameIs(ByVal Name As String) As String
             Me.CommandCollection(2).Parameters(0).Value = CType(Name,String)
-            Return CType(Me.ExecuteScalar(Me.CommandCollection(2)),String)
+            Return CType(QueriesTableAdapter.ExecuteScalar(Me.CommandCollection(2)),String)
         End Function
 
         Public Overloads Overridable Function getAc20UserFromName(ByVal Name As String) As String
             Me.CommandCollection(3).Parameters(0).Value = CType(Name,String)
-            Return CType(Me.ExecuteScalar(Me.CommandCollection(3)),String)
+            Return CType(QueriesTableAdapter.ExecuteScalar(Me.CommandCollection(3)),String)
         End Function
 
         Public Overloads Overridable Function getAC30GUIFromAC20user(ByVal User As String) As Global.System.Nullable(Of Global.System.Guid)
@@ -113,32 +113,11 @@ Namespace sqlserver_localTableAdapters
             Else
                 Me.CommandCollection(4).Parameters(0).Value = CType(User,String)
             End If
-            Dim returnValue As Object = Me.ExecuteScalar(Me.CommandCollection(4))
+            Dim returnValue As Object = QueriesTableAdapter.ExecuteScalar(Me.CommandCollection(4))
             If (returnValue Is Nothing) Then
                 Return New Global.System.Nullable(Of Global.System.Guid)()
             End If
             Return New Global.System.Nullable(Of Global.System.Guid)(CType(returnValue,Global.System.Guid))
-        End Function
-
-        Private Function ExecuteScalar(ByVal command As Global.System.Data.SqlClient.SqlCommand) As Object
-            Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
-            If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
-                        <> Global.System.Data.ConnectionState.Open) Then
-                command.Connection.Open
-            End If
-            Dim returnValue As Object
-            Try
-                returnValue = command.ExecuteScalar
-            Finally
-                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    command.Connection.Close
-                End If
-            End Try
-            If ((returnValue Is Nothing)  _
-                        OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
-                Return Nothing
-            End If
-            Return returnValue
         End Function
     End Class
 
