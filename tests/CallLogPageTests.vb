@@ -152,17 +152,17 @@ Public Class CallLogPageTests
 
     ''' <summary>Each rule of the save refuses with its label and stores nothing.</summary>
     <Theory>
-    <InlineData("ACME", "1", "5", 1, "", "lblShowInvalidCompleteDate")>
-    <InlineData("ACME", "1", "1", -1, "", "lblDateCompletedSetWithNostatus")>
-    <InlineData("ACME", "2", "1", 0, "-2", "lblInvalidTaskDates")>
-    <InlineData("GLOBEX", "1", "1", 0, "", "lblShowNoCustomerServIncTask")>
-    Public Sub SaveRulesRefuseWithTheirLabel(compId As String, taskOption As String, status As String, completedInDays As Integer, dueInDays As String, label As String)
+    <InlineData("ACME", "1", "5", 1, 0, "lblShowInvalidCompleteDate")>
+    <InlineData("ACME", "1", "1", -1, 0, "lblDateCompletedSetWithNostatus")>
+    <InlineData("ACME", "2", "1", 0, -2, "lblInvalidTaskDates")>
+    <InlineData("GLOBEX", "1", "1", 0, 0, "lblShowNoCustomerServIncTask")>
+    Public Sub SaveRulesRefuseWithTheirLabel(compId As String, taskOption As String, status As String, completedInDays As Integer, dueInDays As Integer, label As String)
         Dim calls = Stored.Count("BPO", "tblSrvCallLog"), details = Stored.Count("AC30", "TblZenbeviaTaskDetail")
         Dim c = FillCall(compId, "Refused")
         If taskOption = "2" Then c.Change("rdBtnTaskLst", "2")
         c.Post("Button1", {"ddlStatus", status}, {"txtDateRequested", Date.Today.ToString("yyyy-MM-dd")},
                {"txtDateComplete", If(completedInDays = 0, "", Date.Today.AddDays(completedInDays).ToString("yyyy-MM-dd"))},
-               {"txtDueDate", Date.Today.AddDays(If(dueInDays = "", 0, CInt(dueInDays))).ToString("yyyy-MM-dd")})
+               {"txtDueDate", Date.Today.AddDays(dueInDays).ToString("yyyy-MM-dd")})
         Assert.True(c.Shows(label))
         Assert.False(c.Shows("lblCompletedEmail"))
         Assert.Equal(calls, Stored.Count("BPO", "tblSrvCallLog"))
