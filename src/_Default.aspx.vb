@@ -31,6 +31,9 @@ Public Class _Default
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' user authentication
         If Not HttpContext.Current.User.Identity.IsAuthenticated Then Response.Redirect("~/Account/Login.aspx")
+        HookOnFocus(Page)
+        ClientScript.RegisterHiddenField("__LASTFOCUS", "")
+        If Page.IsPostBack Then ScriptManager.RegisterStartupScript(Me, GetType(_Default), "ScriptDoFocus", SCRIPT_DOFOCUS.Replace("REQUEST_LASTFOCUS", Request("__LASTFOCUS")), True)
         ' Lists are filled only on the first request. On postbacks they come back from view state,
         ' and rebinding would lose the user's selections.
         If Not Page.IsPostBack Then
@@ -1001,8 +1004,9 @@ Public Class _Default
         ' The notify address always gets the plain body (tipo 1), and only when a contact other
         ' than "Select" is chosen.
         If (Not String.IsNullOrWhiteSpace(txtNotifyEmail.Text)) And ddlContact.SelectedItem.Text <> "Select" Then
+            Dim notifyEmail = txtNotifyEmail.Text
             Task.Run(Sub()
-                         SendMail(txtNotifyEmail.Text, 1)
+                         SendMail(notifyEmail, 1)
                      End Sub
                      )
         End If
@@ -1040,12 +1044,12 @@ Public Class _Default
         ' description of the task equals the reason
         txtDescription.Text = txtReason.Text
 
-        ' InStr is 1-based and returns 0 when "Reason:" is missing. Backing off 4 drops the line
+        ' InStr is 1-based and returns 0 when "Reason:" is missing. Backing off 3 drops the line
         ' break and space written before " Reason:".
         pos = InStr(txtComments.Text, "Reason:")
 
         If pos > 3 Then
-            pos -= 4
+            pos -= 3
         End If
 
         ' With "Reason:" missing, pos is 0 and Mid returns an empty string, so any earlier comment
@@ -1069,7 +1073,7 @@ Public Class _Default
         pos = InStr(txtComments.Text, "Reason:")
 
         If pos > 3 Then
-            pos -= 4
+            pos -= 3
         End If
 
         phrase = Mid(txtComments.Text, 1, pos)

@@ -20,10 +20,10 @@ Public Class CallLogPageTests
     End Function
 
     ''' <summary>Logs a call only (btnSubmit), mailing the client contact.</summary>
-    Friend Shared Function LogCall(compId As String, reason As String) As SiteClient
+    Friend Shared Function LogCall(compId As String, reason As String, Optional notifyEmail As String = "") As SiteClient
         Dim c = FillCall(compId, reason)
         c.Check("chkLstEmails", 1)
-        c.Post("btnSubmit")
+        c.Post("btnSubmit", {"txtNotifyEmail", notifyEmail})
         Return c
     End Function
 
@@ -94,7 +94,27 @@ Public Class CallLogPageTests
         Assert.Equal("jane.sample@company.example", c.Value("txtZenbeviaEmail"))
         Assert.Equal("1", c.Value("ddlDepart"))
         Assert.Equal("Transfer", c.Value("txtSolution"))
-        Assert.Equal("Comments:" & vbCrLf & " Reason: Wants a quote" & vbCrLf & " Solution: Transfer", c.Value("txtComments"))
+        Assert.Equal("Comments:" & vbLf & " Reason: Wants a quote" & vbLf & " Solution: Transfer", c.Value("txtComments"))
+    End Sub
+
+    <Fact>
+    Public Sub EditsOfReasonAndSolutionRebuildTheCommentsAndKeepTheUsersText()
+        Dim c = WithCustomer("ACME")
+        c.Change("txtReason", "Printer jams")
+        Assert.Equal("Comments:" & vbLf & " Reason: Printer jams" & vbLf & " Solution: ", c.Value("txtComments"))
+        c.Fields(c.Name("txtComments")) = c.Value("txtComments").Replace("Comments:", "Customer angry")
+        c.Change("txtSolution", "Cleaned the roller")
+        Assert.Equal("Comments: Customer angry" & vbLf & " Reason: Printer jams" & vbLf & " Solution: Cleaned the roller", c.Value("txtComments"))
+    End Sub
+
+    <Fact>
+    Public Sub AutoPostbackFocusesTheFieldTabbedTo()
+        Dim c = WithCustomer("ACME")
+        Dim issueCat = Regex.Match(c.Html, "\bid=""([^""]*_ddlIssueCat)""").Groups(1).Value
+        Assert.Matches("id=""" & issueCat & """[^>]*onfocus=""[^""]*__LASTFOCUS", c.Html)
+        c.Fields("__LASTFOCUS") = issueCat
+        c.Change("txtReason", "Printer jams")
+        Assert.Contains("document.getElementById('" & issueCat & "').focus();", c.Html)
     End Sub
 
     <Fact>
@@ -114,7 +134,8 @@ Public Class CallLogPageTests
     <Fact>
     Public Sub LoggingACallStoresItAndMailsTheCallNumber()
         Dim before = Stored.Count("BPO", "tblSrvCallLog")
-        Dim c = LogCall("ACME", "Call only " & Guid.NewGuid().ToString("N"))
+        Dim notify = Guid.NewGuid().ToString("N") & "@watch.example"
+        Dim c = LogCall("ACME", "Call only " & Guid.NewGuid().ToString("N"), notify)
         Assert.Equal(before + 1, Stored.Count("BPO", "tblSrvCallLog"))
         Dim id = CLng(Scalar("BPO", "SELECT MAX(ID) FROM tblSrvCallLog"))
         Assert.Equal("Road Runner", Scalar("BPO", "SELECT Contact FROM tblSrvCallLog WHERE ID = $0", id))
@@ -123,6 +144,7 @@ Public Class CallLogPageTests
         Assert.Equal("", c.Value("txtReason"))
         Assert.Equal("0", c.Value("ddlCustomerName"))
         Assert.NotNull(WaitForMail("Customer Service Call #" & id, "road.runner@acme.example"))
+        Assert.NotNull(WaitForMail("Customer Service Call #" & id, notify))
     End Sub
 
     <Fact>

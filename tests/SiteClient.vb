@@ -130,7 +130,8 @@ Public Class SiteClient
         Next
         For Each m As Match In Regex.Matches(Html, "<textarea\b([^>]*)>(.*?)</textarea>", RegexOptions.Singleline)
             Dim n = Attr(m.Groups(1).Value, "name")
-            If n IsNot Nothing Then Fields(n) = WebUtility.HtmlDecode(Regex.Replace(m.Groups(2).Value, "^\r?\n", ""))
+            ' A multi-line text box goes back as the UpdatePanel's async postback sends it: line breaks as LF.
+            If n IsNot Nothing Then Fields(n) = WebUtility.HtmlDecode(Regex.Replace(m.Groups(2).Value, "^\r?\n", "")).Replace(vbCrLf, vbLf)
         Next
     End Sub
 
