@@ -19,7 +19,7 @@ Public Class CallLogPageTests
         Return c
     End Function
 
-    ''' <summary>Logs a call only (btnSubmit), mailing the client contact.</summary>
+    ''' <summary>Logs a call only (btnSubmit), mailing the client contact and any notify address.</summary>
     Friend Shared Function LogCall(compId As String, reason As String, Optional notifyEmail As String = "") As SiteClient
         Dim c = FillCall(compId, reason)
         c.Check("chkLstEmails", 1)
