@@ -3,7 +3,7 @@ Imports System.Net.Http
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' Drives the running site as a browser without script does: keeps its cookies, reads the fields of
+''' Drives the running site as a browser does: keeps its cookies, reads the fields of
 ''' the page it got and posts them back with the changes a user makes.
 ''' </summary>
 Public Class SiteClient
