@@ -88,7 +88,7 @@ Public Class Log
 
         Next
         'setup the content disposition for the excel file
-        Context.Response.AppendHeader("Content-Disposition", "attachment; filename=" + name + ".csv")
+        Context.Response.AppendHeader("Content-Disposition", "attachment; filename=""" + name + ".csv""")
         'write the file to the response stream
         Context.Response.End()
     End Sub

@@ -259,7 +259,7 @@ Public Class _Default
             ' handler rewrites only its own slot, so the list needs at least six items in this
             ' order.
             chkLstEmails.Items.Item(0).Value = adp_setup4.ZENBEVIAEmailFromNameIs(ddlServiceby.SelectedValue)
-            chkLstEmails.Items.Item(3).Value = ddlTransfer.SelectedValue
+            chkLstEmails.Items.Item(3).Value = If(IsNumeric(ddlTransfer.SelectedValue), "", ddlTransfer.SelectedValue)
 
             adp_quries.Dispose()
             Call Fill_Company_Contact()
@@ -517,6 +517,8 @@ Public Class _Default
         Dim adp_service As New sqlserver_localTableAdapters.tblSrvCallLogTableAdapter
         Dim save As Long
 
+        ' A call logged alone has no task; an ID left from an earlier task save is not its own.
+        currentTaskID.Value = ""
         save = adp_service.Insert(ddlCustomerName.SelectedItem.Text, ddlCustomerName.SelectedValue, txtOtherCustomerID.Text, txtEmailClient.Text,
                                   ddlContact.SelectedItem.Text, txtOtherContact.Text, txtManager.Text, txtManagerEmail.Text, txtReason.Text, ddlCategory.SelectedItem.Text,
                                   ddlIssueCat.SelectedItem.Text, txtSolution.Text, ddlTransfer.SelectedItem.Text, ddlDepart.SelectedItem.Text, CDate(startTime.Value),
@@ -633,9 +635,8 @@ Public Class _Default
             Call Reset_All_Drops()
             Call Set_Defaults()
 
-            Button1.Enabled = True
-
         End If
+        Button1.Enabled = True
     End Sub
     '2100
 
@@ -965,6 +966,9 @@ Public Class _Default
             Mailer.Send(Email1)
 
         Catch ex As Exception
+        Finally
+            If Mailer IsNot Nothing Then Mailer.Dispose()
+            If Email1 IsNot Nothing Then Email1.Dispose()
         End Try
     End Sub
     '2400
@@ -1044,16 +1048,16 @@ Public Class _Default
         ' description of the task equals the reason
         txtDescription.Text = txtReason.Text
 
-        ' InStr is 1-based and returns 0 when "Reason:" is missing. Backing off 3 drops the line
-        ' break and space written before " Reason:".
+        ' InStr is 1-based and returns 0 when "Reason:" is missing; then the whole text is kept.
+        ' Backing off 3 drops the line break and space written before " Reason:".
         pos = InStr(txtComments.Text, "Reason:")
 
-        If pos > 3 Then
+        If pos = 0 Then
+            pos = Len(txtComments.Text)
+        ElseIf pos > 3 Then
             pos -= 3
         End If
 
-        ' With "Reason:" missing, pos is 0 and Mid returns an empty string, so any earlier comment
-        ' text is dropped.
         phrase = Mid(txtComments.Text, 1, pos)
 
         ' comments Phrase can delete unnecessary reason and Solution.
@@ -1072,7 +1076,9 @@ Public Class _Default
         ' finds the other's "Reason:" marker.
         pos = InStr(txtComments.Text, "Reason:")
 
-        If pos > 3 Then
+        If pos = 0 Then
+            pos = Len(txtComments.Text)
+        ElseIf pos > 3 Then
             pos -= 3
         End If
 

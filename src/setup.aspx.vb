@@ -40,6 +40,8 @@ Public Class setup
     End Sub
 
     Protected Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+        ' The required-field validators have run on the server; a page they refuse saves nothing.
+        If Not Page.IsValid Then Return
         ' Clearing first keeps a repeated save from adding IssueName or IssueDescription a second
         ' time.
         tblsrvissuecategoryDS.InsertParameters.Clear()

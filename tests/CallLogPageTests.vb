@@ -54,7 +54,7 @@ Public Class CallLogPageTests
             Assert.Equal({"Select", "Other", "Pat Boss", "Road Runner", "Wile Coyote"}, c.Options("ddlContact").Select(Function(o) o(1)))
             Assert.Equal("Pat Boss", c.Value("txtManager"))
             Assert.Equal("pat.boss@acme.example", c.Value("txtManagerEmail"))
-            Assert.Equal({"ann.agent@company.example", "", "pat.boss@acme.example", "0", "amy.aide@acme.example"},
+            Assert.Equal({"ann.agent@company.example", "", "pat.boss@acme.example", "", "amy.aide@acme.example"},
                          Enumerable.Range(0, 5).Select(Function(i) c.BoxValue("chkLstEmails$" & i)))
             Assert.Matches("href=""[^""]*Log.aspx\?CompID=ACME"">\d+/\d+/\d{4} ", c.Html)
         Next
@@ -105,6 +105,11 @@ Public Class CallLogPageTests
         c.Fields(c.Name("txtComments")) = c.Value("txtComments").Replace("Comments:", "Customer angry")
         c.Change("txtSolution", "Cleaned the roller")
         Assert.Equal("Comments: Customer angry" & vbLf & " Reason: Printer jams" & vbLf & " Solution: Cleaned the roller", c.Value("txtComments"))
+
+        Dim typedFirst = WithCustomer("ACME")
+        typedFirst.Fields(typedFirst.Name("txtComments")) = "Customer angry"
+        typedFirst.Change("txtReason", "Printer jams")
+        Assert.Equal("Comments: Customer angry" & vbLf & " Reason: Printer jams" & vbLf & " Solution: ", typedFirst.Value("txtComments"))
     End Sub
 
     <Fact>
@@ -155,6 +160,11 @@ Public Class CallLogPageTests
         Assert.True(c.Shows("lblCompletedEmail"))
         Assert.Equal(before + 1, Stored.Count("AC30", "TblZenbeviaTaskDetail WHERE TaskId = '5000'"))
         Assert.Equal("5000", Scalar("BPO", "SELECT TaskID FROM tblSrvCallLog ORDER BY ID DESC LIMIT 1"))
+
+        c.Change("ddlCustomerName", "ACME")
+        c.Change("ddlContact", c.Options("ddlContact")(3)(0))
+        c.Post("btnSubmit")
+        Assert.Equal("", Scalar("BPO", "SELECT TaskID FROM tblSrvCallLog ORDER BY ID DESC LIMIT 1"))
     End Sub
 
     <Fact>
@@ -186,6 +196,7 @@ Public Class CallLogPageTests
                {"txtDateComplete", If(completedInDays = 0, "", Date.Today.AddDays(completedInDays).ToString("yyyy-MM-dd"))},
                {"txtDueDate", Date.Today.AddDays(dueInDays).ToString("yyyy-MM-dd")})
         Assert.True(c.Shows(label))
+        Assert.DoesNotContain("disabled", Regex.Match(c.Html, "<input[^>]*\$Button1""[^>]*>").Value)
         Assert.False(c.Shows("lblCompletedEmail"))
         Assert.Equal(calls, Stored.Count("BPO", "tblSrvCallLog"))
         Assert.Equal(details, Stored.Count("AC30", "TblZenbeviaTaskDetail"))

@@ -33,7 +33,7 @@ Public Class LogPageTests
         c.Fields("__EVENTTARGET") = c.Name("lblExport")
         c.Post(Nothing)
         Assert.Equal("text/csv", c.Response.Content.Headers.ContentType.MediaType)
-        Assert.Contains("filename=Excel Export.csv", c.Response.Content.Headers.GetValues("Content-Disposition").First())
+        Assert.Contains("filename=""Excel Export.csv""", c.Response.Content.Headers.GetValues("Content-Disposition").First())
         Dim bytes = c.Response.Content.ReadAsByteArrayAsync().Result
         Assert.Equal({CByte(&HEF), CByte(&HBB), CByte(&HBF)}, bytes.Take(3).ToArray())
         Return Encoding.UTF8.GetString(bytes, 3, bytes.Length - 3)
