@@ -490,6 +490,9 @@ Public Class _Default
                 ddlAssignedTo.SelectedValue = ddlTransfer.SelectedItem.Text
             Catch ex As Exception
             End Try
+        Else
+            ' Back on the placeholder, no employee is chosen, so the transfer slot mails nobody.
+            chkLstEmails.Items.Item(3).Value = ""
         End If
 
     End Sub
