@@ -42,7 +42,6 @@ Public Class _Default
         End If
     End Sub
 
-    '400
     'Procedure used to set cursor focus
     Public Sub HookOnFocus(CurrentControl As Control)
         If TypeOf CurrentControl Is TextBox Or
@@ -62,7 +61,6 @@ Public Class _Default
         End If
     End Sub
 
-    '1160
     'Set All DropDown List on page
     Public Sub Fill_DropDowns()
         Dim dt_cmpy, dt_setup3, dt_depart, dt_issuecat, dt_tsk_cat, dt_requestedby As DataTable
@@ -195,10 +193,8 @@ Public Class _Default
         An_Other_Company = Nothing
         Select_Company = Nothing
 
-        '400
     End Sub
 
-    '600
     'Procedure dropdownlist Customer Name
     Protected Sub ddlCustomerName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ddlCustomerName.SelectedIndexChanged
         Dim adp_setup4 As New sqlserver_localTableAdapters.tblGSUserSetup4TableAdapter
@@ -266,10 +262,8 @@ Public Class _Default
             Call Get_Daily_Log()
         End If
 
-        '600
     End Sub
 
-    '800
     'Procedure for clearing all text box except Reason and Solution
     Public Sub Clear_TexBoxes()
         ' Assumes the master page has a ContentPlaceHolder "MainContent" holding mainUpdatePanel;
@@ -287,9 +281,7 @@ Public Class _Default
             End If
         Next
     End Sub
-    '800
 
-    '900
     'Procedure for clearing all text boxes
     Public Sub Clear_All_TexBoxes()
         Dim updatePanel As UpdatePanel = DirectCast(DirectCast(Master.FindControl("MainContent"), ContentPlaceHolder).FindControl("mainUpdatePanel"), UpdatePanel)
@@ -302,7 +294,6 @@ Public Class _Default
             End If
         Next
     End Sub
-    '900
 
     'Procedure for clearing Task panel
     Public Sub Clear_Task_TextBoxes()
@@ -316,7 +307,6 @@ Public Class _Default
         Next
     End Sub
 
-    '1000
     'Procedure for get CompanyID and contact
     Public Sub Fill_Company_Contact()
         Dim dt_usetup1, dt_manager, dt_Asistants As DataTable
@@ -370,9 +360,7 @@ Public Class _Default
         An_Other_Company = Nothing
         Select_Company = Nothing
     End Sub
-    '1000
 
-    '1100
     'Procedure: Changing companyID
     Protected Sub txtCustomerID_TextChanged(sender As Object, e As EventArgs) Handles txtCustomerID.TextChanged
         ' Upper-casing lets lower-case input match the list values, because the value match is
@@ -388,10 +376,8 @@ Public Class _Default
         End Try
 
         ddlCustomerName_SelectedIndexChanged(Me, e)
-        '1100
     End Sub
 
-    '1200
     'Procedure: Choosing a contact and show other Contact textbox
     Protected Sub ddlContact_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ddlContact.SelectedIndexChanged
 
@@ -424,9 +410,7 @@ Public Class _Default
 
         End If
     End Sub
-    '1200
 
-    '1300
     Public Sub Reset_DropDown(id As String)
         Dim updatePanel As UpdatePanel = DirectCast(DirectCast(Master.FindControl("MainContent"), ContentPlaceHolder).FindControl("mainUpdatePanel"), UpdatePanel)
 
@@ -461,7 +445,6 @@ Public Class _Default
     End Sub
 
 
-    '1600
     'Procedure Make a transfer - When user select an employee to transfer, that employee's department is fill automatic
     Protected Sub ddlTransfer_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ddlTransfer.SelectedIndexChanged
         txtZenbeviaEmail.Text = ddlTransfer.SelectedValue
@@ -496,9 +479,7 @@ Public Class _Default
         End If
 
     End Sub
-    '1600
 
-    '1700
     Public Sub Set_Defaults()
         txtTimeExpend.Text = "5"
 
@@ -513,9 +494,7 @@ Public Class _Default
         End Try
 
     End Sub
-    '1700
 
-    '1800
     Protected Sub btnSubmit_Click(sender As Object, e As EventArgs) Handles btnSubmit.Click
         Dim adp_service As New sqlserver_localTableAdapters.tblSrvCallLogTableAdapter
         Dim save As Long
@@ -550,9 +529,7 @@ Public Class _Default
         Call Set_Defaults()
 
     End Sub
-    '1800
 
-    '1900
     Public Sub Get_Daily_Log()
         If Not IsNumeric(ddlCustomerName.SelectedValue) Then
             Dim d As DateTime?
@@ -578,9 +555,7 @@ Public Class _Default
         lnklog.Attributes("href") = ""
         lnklog.InnerText = ""
     End Sub
-    '1900
 
-    '2000
     'Change of page layout when changing option on radio buton
     Protected Sub rdBtnTaskLst_SelectedIndexChanged(sender As Object, e As EventArgs) Handles rdBtnTaskLst.SelectedIndexChanged
         ' Value 2 is the new-request option. Its panel and its two required validators are
@@ -597,9 +572,7 @@ Public Class _Default
 
         End If
     End Sub
-    '2000
 
-    '2100
     'Using the if statement return the whole method to execute call and task
     Protected Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Button1.Enabled = False
@@ -641,9 +614,7 @@ Public Class _Default
         End If
         Button1.Enabled = True
     End Sub
-    '2100
 
-    '2200
     'This method return a boolean to confirm if task was insert.
     Public Function FieldsAreGood() As Boolean
         ' Hides every error label first so only the failure of this attempt shows.
@@ -759,7 +730,7 @@ Public Class _Default
 
                 ' Falls back to an empty Guid so the insert always gets a non-null value.
                 If (Accout Is Nothing) Then
-                    Accout = New Guid("00000000-0000-0000-0000-000000000000")
+                    Accout = Guid.Empty
                 End If
 
                 'SERVICE BY GUI
@@ -767,7 +738,7 @@ Public Class _Default
                 Dim Gui As Guid? = adp_tblsetup4.getAC30GUIFromAC20user(Setup4)
 
                 If (Gui Is Nothing) Then
-                    Gui = New Guid("00000000-0000-0000-0000-000000000000") ' reset GUID
+                    Gui = Guid.Empty ' reset GUID
                 End If
 
 
@@ -801,7 +772,7 @@ Public Class _Default
                 End If
 
                 'Task information insert to TblZENBEVIATaskRequest
-                '396  Procedure on Task request item selected and insert record 
+                'Procedure on Task request item selected and insert record 
                 Dim adp_requestTSK As sqlserver_localTableAdapters.TblZenbeviaTaskRequestTableAdapter
                 adp_requestTSK = New sqlserver_localTableAdapters.TblZenbeviaTaskRequestTableAdapter
 
@@ -820,7 +791,7 @@ Public Class _Default
                 Dim AccoutRequest As Guid? = adp_tblsetup4.getAC30GUIFromAC20user(UserTaskRequest)
 
                 If (AccoutRequest Is Nothing) Then
-                    AccoutRequest = New Guid("00000000-0000-0000-0000-000000000000") 'reset GUID
+                    AccoutRequest = Guid.Empty 'reset GUID
                 End If
 
 
@@ -833,7 +804,7 @@ Public Class _Default
                 End If
 
                 If (GuiRequest Is Nothing) Then
-                    GuiRequest = New Guid("00000000-0000-0000-0000-000000000000")
+                    GuiRequest = Guid.Empty
                 End If
 
 
@@ -846,7 +817,7 @@ Public Class _Default
                 End If
 
                 If (ManagerGui Is Nothing) Then
-                    ManagerGui = New Guid("00000000-0000-0000-0000-000000000000")
+                    ManagerGui = Guid.Empty
                 End If
 
                 'PRIMARY RESOURCE GUI
@@ -867,7 +838,7 @@ Public Class _Default
 
 
                 If (PRGuiRequest Is Nothing) Then
-                    PRGuiRequest = New Guid("00000000-0000-0000-0000-000000000000")
+                    PRGuiRequest = Guid.Empty
                 End If
 
 
@@ -876,7 +847,7 @@ Public Class _Default
                 Dim Gui3 As Guid? = adp_tblsetup4.getAC30GUIFromAC20user(RecordServiceby)
 
                 If (Gui3 Is Nothing) Then
-                    Gui3 = New Guid("00000000-0000-0000-0000-000000000000") ' reset GUID
+                    Gui3 = Guid.Empty ' reset GUID
                 End If
 
                 'Status 1 open, 5 close
@@ -902,15 +873,13 @@ Public Class _Default
         Return False
 
     End Function
-    '2200
 
-    '2300
     'using try confirm and method return boolean if need the date are position correct.
     Public Function DatesAreGood() As Boolean
-        Dim asd As New DateTime
+        Dim parsedDate As New DateTime
         Dim datesOK As Boolean = False
         'tryparse both textboxes at one time
-        datesOK = DateTime.TryParse(txtDueDate.Text.Trim(), asd) And DateTime.TryParse(txtDateRequested.Text.Trim(), asd)
+        datesOK = DateTime.TryParse(txtDueDate.Text.Trim(), parsedDate) And DateTime.TryParse(txtDateRequested.Text.Trim(), parsedDate)
 
         If datesOK Then
 
@@ -930,9 +899,7 @@ Public Class _Default
         End If
         Return datesOK
     End Function
-    '2300
 
-    '2400
     'The next procedure Send mails as needed
     Public Sub SendMail(Email As String, tipo As Integer)
         Dim Email1 As MailMessage
@@ -974,16 +941,12 @@ Public Class _Default
             If Email1 IsNot Nothing Then Email1.Dispose()
         End Try
     End Sub
-    '2400
 
-    '2500
     Protected Sub txtEmailClient_TextChanged(sender As Object, e As EventArgs) Handles txtEmailClient.TextChanged
         ' Slot 1 follows manual edits to the client email.
         chkLstEmails.Items.Item(1).Value = txtEmailClient.Text
     End Sub
-    '2500
 
-    '2600
     'This Procedure gets email address of choosing check box list items
     Public Sub Mail_Targets(tipo As Integer)
         If CDbl(rdBtnTaskLst.SelectedValue) = 2 Then
@@ -1018,9 +981,7 @@ Public Class _Default
                      )
         End If
     End Sub
-    '2600
 
-    '2700
     'Changes on serviceby check corresponding email system use
     Protected Sub ddlServiceby_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ddlServiceby.SelectedIndexChanged
         Dim adp_setup4 As New sqlserver_localTableAdapters.tblGSUserSetup4TableAdapter
@@ -1030,16 +991,12 @@ Public Class _Default
 
         adp_setup4.Dispose()
     End Sub
-    '2700
 
-    '2800
     Protected Sub txtManagerEmail_TextChanged(sender As Object, e As EventArgs) Handles txtManagerEmail.TextChanged
         ' Slot 2 follows manual edits to the manager email.
         chkLstEmails.Items.Item(2).Value = txtManagerEmail.Text
     End Sub
-    '2800
 
-    '2900
     'Procedure Re-generate the comments text box without reason and Solution duplicated
     Protected Sub txtReason_TextChanged(sender As Object, e As EventArgs) Handles txtReason.TextChanged
         ' Keeps the comment text before the first "Reason:", strips "Comments:" labels and CRLF
@@ -1067,9 +1024,7 @@ Public Class _Default
         txtComments.Text = Trim("Comments: " + Replace(Replace(phrase, "Comments:", String.Empty), vbCrLf, String.Empty)) + vbCrLf + " Reason: " + txtReason.Text + vbCrLf + " Solution: " + txtSolution.Text
 
     End Sub
-    '2900
 
-    '3000
     'Procedure Re-generate the comments text box without reason and Solution duplicated
     Protected Sub txtSolution_TextChanged(sender As Object, e As EventArgs) Handles txtSolution.TextChanged
         Dim phrase As String
@@ -1090,9 +1045,7 @@ Public Class _Default
         txtComments.Text = Trim("Comments: " + Replace(Replace(phrase, "Comments:", String.Empty), vbCrLf, String.Empty)) + vbCrLf + " Reason: " + txtReason.Text + vbCrLf + " Solution: " + txtSolution.Text
 
     End Sub
-    '3000
 
-    '3100
     'This procedure renew HTML TEMPLATE ABOUT EMAIL On radio button change.
 
     Public Function email_task_page() As String
@@ -1130,9 +1083,6 @@ Public Class _Default
 
         Return email_tsk_page
     End Function
-    '3100
-
-    '3200
 
     Public Function email_incident_page() As String
 
@@ -1220,6 +1170,5 @@ Public Class _Default
 
         Return email_incidident_page
     End Function
-    '3200
 
 End Class
