@@ -23,7 +23,7 @@ Public Class Log
             hidCompID.Value = companyID
         Else
             'get all the phone log
-            tblsrvcallLogDS.SelectCommand = String.Format("Select * From tblSrvCallLog order by endtime desc ")
+            tblsrvcallLogDS.SelectCommand = "Select * From tblSrvCallLog order by endtime desc "
             ' The literal "CompID" means no filter; lblExport_Click compares hidCompID against it,
             ' so both must keep the same text.
             txtCompID.Text = "CompID"
@@ -34,15 +34,15 @@ Public Class Log
     End Sub
 
     Protected Sub lblExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles lblExport.Click
-        Dim dtCallLog As New sqlserver_localTableAdapters.tblSrvCallLog1TableAdapter()
+        Dim adpCallLog As New sqlserver_localTableAdapters.tblSrvCallLog1TableAdapter()
         Dim table As DataTable
         ' get data from tblsrvcalllog table from sqlserver_local.mdf
         If StrComp(hidCompID.Value, "CompID") = 0 Then
-            table = dtCallLog.GetData()
+            table = adpCallLog.GetData()
         Else
             ' hidCompID carries the filter across the postback, because Get_Daily_log runs only on
             ' first load.
-            table = dtCallLog.GetDataBy(hidCompID.Value.ToString())
+            table = adpCallLog.GetDataBy(hidCompID.Value)
         End If
 
         ExportToSpreadsheet(table, "Excel Export")
