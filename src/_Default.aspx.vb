@@ -237,8 +237,6 @@ Public Class _Default
             RequiredFieldValidator3.Enabled = False
             RequiredFieldValidator4.Enabled = False
         Else
-            Dim adp_quries As New sqlserver_localTableAdapters.QueriesTableAdapter
-
             Try
                 ddlServiceby.SelectedValue = adp_setup4.GetFullName(HttpContext.Current.User.Identity.Name)
             Catch ex As Exception
@@ -257,7 +255,6 @@ Public Class _Default
             chkLstEmails.Items.Item(0).Value = adp_setup4.ZENBEVIAEmailFromNameIs(ddlServiceby.SelectedValue)
             chkLstEmails.Items.Item(3).Value = If(IsNumeric(ddlTransfer.SelectedValue), "", ddlTransfer.SelectedValue)
 
-            adp_quries.Dispose()
             Call Fill_Company_Contact()
             Call Get_Daily_Log()
         End If
